@@ -60,10 +60,8 @@ Public Class JobTests
 
     <Fact>
     Sub LinksAndGuestMenuHandTheirPageToTheBrowser()
-        Dim start = draraRa.My.MyProject.Forms.Start
-        Dim download = draraRa.My.MyProject.Forms.download
-        start.Show()
-        download.Show()
+        Dim start As draraRa.Start = Shown("Start")
+        Dim download As draraRa.download = Shown("download")
         ' Mono can't reach a browser from here: the Win32Exception shows that the address reached Process.Start.
         For Each clicked As Action In {Sub() Click(start.Login), Sub() Click(start.Join), Sub() Click(start.AsGuest),
                                        Sub() Click(start.lnk_youtube), Sub() Click(start.lnk_lanvirix),
@@ -74,8 +72,7 @@ Public Class JobTests
 
     <Fact>
     Sub VideoDownloadMenuOpensTheDownloadWindow()
-        Dim start = draraRa.My.MyProject.Forms.Start
-        start.Show()
+        Dim start As draraRa.Start = Shown("Start")
         start.DownloadToolStripMenuItem.PerformClick()
         Assert.Equal({"download", "Start"}, OpenNames())
     End Sub
