@@ -13,9 +13,9 @@ Public Class download
 
     Private Sub Btn_search_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Btn_search.Click
         Dim SearchTxt As String = Txt_search.Text
-        ' Only spaces change, to "+": "funny cats" gives tag/funny+cats.html. Nothing else is
-        ' encoded.
-        Dim SearchTxtrepalce = SearchTxt.Replace(" ", "+")
+        ' Spaces change to "+": "funny cats" gives tag/funny+cats.html. Characters with a meaning
+        ' in an address, such as "#", "&" or "+", are %-encoded.
+        Dim SearchTxtrepalce = Uri.EscapeDataString(SearchTxt).Replace("%20", "+")
         If SearchTxtrepalce = "" Then
             MessageBox.Show("Oops!!!We Can't Search this way.Please Type something to search videos on web", "Warning", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         Else
