@@ -57,16 +57,16 @@ Public Class Start
     End Sub
 
     Private Sub Btn_search_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_search.Click
-        Dim hs As Object = Uri.EscapeDataString(Txt_search.Text).Replace("%20", "+")
+        Dim SearchTxtReplace = Uri.EscapeDataString(Txt_search.Text).Replace("%20", "+")
         ' Only an empty box is refused. A box of only spaces turns into "+" signs and is still
         ' searched.
-        If hs = "" Then
+        If SearchTxtReplace = "" Then
             MessageBox.Show("Oops!!!We Can't Search this way.Please Type something to search videos on web", "Warning", MessageBoxButtons.OK, MessageBoxIcon.Warning)
         Else
             ' Spaces become "+" so the query fits in one URL path segment, e.g. "cat video" gives
             ' ".../4/tag/cat+video.html". Characters with a meaning in an address, such as "#", "/"
             ' or "+", are %-encoded.
-            Process.Start("http://guest.drarara.example/4/tag/" + hs + ".html")
+            Process.Start("http://guest.drarara.example/4/tag/" + SearchTxtReplace + ".html")
         End If
     End Sub
 

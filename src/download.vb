@@ -12,15 +12,14 @@ Public Class download
     End Sub
 
     Private Sub Btn_search_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Btn_search.Click
-        Dim SearchTxt As String = Txt_search.Text
         ' Spaces change to "+": "funny cats" gives tag/funny+cats.html. Characters with a meaning
         ' in an address, such as "#", "&" or "+", are %-encoded.
-        Dim SearchTxtrepalce = Uri.EscapeDataString(SearchTxt).Replace("%20", "+")
-        If SearchTxtrepalce = "" Then
+        Dim SearchTxtReplace = Uri.EscapeDataString(Txt_search.Text).Replace("%20", "+")
+        If SearchTxtReplace = "" Then
             MessageBox.Show("Oops!!!We Can't Search this way.Please Type something to search videos on web", "Warning", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         Else
             ' Given a URL, Process.Start opens the user's default browser, not an embedded pane.
-            System.Diagnostics.Process.Start("http://guest.tubeportal.example/4/tag/" + SearchTxtrepalce + ".html")
+            System.Diagnostics.Process.Start("http://guest.tubeportal.example/4/tag/" + SearchTxtReplace + ".html")
         End If
     End Sub
 End Class
