@@ -1,8 +1,8 @@
 Public Class UpdateVersion
 
-    Private Sub Update_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub UpdateVersion_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        ' Load in index of Update.php version
+        ' The top pane, with scroll bars off, shows only the logo image.
         Me.WebBrowser2.Navigate("http://download.example/images/product_logo.jpg")
 
         ' Navigate returns at once, so both pages load side by side.
